@@ -6,9 +6,24 @@ Public Class AppTests
                 Global.My.Resources.Purple_WhiteOrb, Global.My.Resources.red_orb_by_akiranyo_d228g2k}
     End Function
 
+    Private Shared Function Encoded(images As IEnumerable(Of Image)) As IEnumerable(Of String)
+        Dim converter As New ImageConverter()
+        Return images.Select(Function(image) Convert.ToBase64String(CType(converter.ConvertTo(image, GetType(Byte())), Byte()))).OrderBy(Function(text) text)
+    End Function
+
     <Fact>
     Public Sub EveryImageOfMyResourcesLoads()
         Assert.All(Images(), Sub(image) Assert.NotNull(image))
     End Sub
 
+    <Fact>
+    Public Sub Form1ShowsTheSevenImages()
+        Using form As New Form1()
+            form.Show()
+            Assert.Equal("OriginalSpaceGame", form.Text)
+            Dim boxes = form.Controls.OfType(Of PictureBox)().ToList()
+            Assert.Equal(Encoded(Images()), Encoded(boxes.Select(Function(box) box.Image)))
+            Assert.All(boxes, Sub(box) Assert.True(form.ClientRectangle.Contains(box.Bounds)))
+        End Using
+    End Sub
 End Class
